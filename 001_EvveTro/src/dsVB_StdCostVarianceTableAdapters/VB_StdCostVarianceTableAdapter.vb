@@ -1,0 +1,20 @@
+Namespace dsVB_StdCostVarianceTableAdapters
+    Partial Public Class VB_StdCostVarianceTableAdapter
+        Public Property SelectCommandTimeout() As Integer
+            Get
+                Return Me.Adapter.SelectCommand.CommandTimeout()
+            End Get
+            Set(ByVal value As Integer)
+                If(Me.CommandCollection(0) Is Nothing) Then
+                    Return
+                End If
+                Dim x As Global.System.Data.SqlClient.SqlCommand
+                ' Applied to every stored command because each fetch reuses command zero, so the
+                ' timeout holds for all later fetches.
+                For Each x In Me.CommandCollection
+                    x.CommandTimeout = value
+                Next
+            End Set
+        End Property
+    End Class
+End Namespace
