@@ -40,6 +40,7 @@ Partial Class MainForm
         Me.RunButton = New System.Windows.Forms.Button()
         Me.QueryList = New System.Windows.Forms.ListBox()
         Me.ResultGrid = New System.Windows.Forms.DataGridView()
+        Me.ReportViewer = New CrystalDecisions.Windows.Forms.CrystalReportViewer()
         Me.InputPanel.SuspendLayout()
         CType(Me.WorkOrderUpDown, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.YearUpDown, System.ComponentModel.ISupportInitialize).BeginInit()
@@ -182,10 +183,17 @@ Partial Class MainForm
         Me.ResultGrid.Name = "ResultGrid"
         Me.ResultGrid.ReadOnly = True
         '
+        'ReportViewer
+        '
+        Me.ReportViewer.Dock = System.Windows.Forms.DockStyle.Bottom
+        Me.ReportViewer.Name = "ReportViewer"
+        Me.ReportViewer.Size = New System.Drawing.Size(760, 250)
+        '
         'MainForm
         '
-        Me.ClientSize = New System.Drawing.Size(1100, 600)
+        Me.ClientSize = New System.Drawing.Size(1100, 700)
         Me.Controls.Add(Me.ResultGrid)
+        Me.Controls.Add(Me.ReportViewer)
         Me.Controls.Add(Me.QueryList)
         Me.Controls.Add(Me.InputPanel)
         Me.Name = "MainForm"
@@ -220,4 +228,5 @@ Partial Class MainForm
     Friend WithEvents RunButton As System.Windows.Forms.Button
     Friend WithEvents QueryList As System.Windows.Forms.ListBox
     Friend WithEvents ResultGrid As System.Windows.Forms.DataGridView
+    Friend WithEvents ReportViewer As CrystalDecisions.Windows.Forms.CrystalReportViewer
 End Class

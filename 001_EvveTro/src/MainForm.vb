@@ -3,6 +3,12 @@ Public Class MainForm
     ' Every report query of the program, by the name the list shows; each reads its inputs when it runs.
     Private ReadOnly Queries As New Dictionary(Of String, Func(Of DataTable))
 
+    ' The queries whose rows a report shows, with that report's cached wrapper.
+    Private ReadOnly Reports As New Dictionary(Of String, CrystalDecisions.ReportSource.ICachedReport) From {
+        {"Item rank by category by date", New CachedItemRankByAllCustomerReport()},
+        {"Std cost variance by company", New CachedVB_StdCostVariance_CompanyReport()},
+        {"Customer summary LYTD/YTD/open SO", New CachedCustomerDashboardReport()}}
+
     Private Sub MainForm_Load(ByVal sender As Object, ByVal e As EventArgs) Handles MyBase.Load
         Queries.Add("AP top 50 vendors", Function() New dsAPTop50VendorReportTableAdapters.APTop50VendorTableAdapter().GetDataByDate(StartDatePicker.Value.Date, EndDatePicker.Value.Date))
         Queries.Add("Backlog by SKU", Function() New dsBacklogBySKUTableAdapters.BacklogBySKUTableAdapter().GetData())
@@ -39,7 +45,14 @@ Public Class MainForm
 
     Private Sub RunButton_Click(ByVal sender As Object, ByVal e As EventArgs) Handles RunButton.Click
         Try
-            ResultGrid.DataSource = Queries(CStr(QueryList.SelectedItem))()
+            Dim table = Queries(CStr(QueryList.SelectedItem))()
+            ResultGrid.DataSource = table
+            ReportViewer.ReportSource = Nothing
+            If Reports.ContainsKey(CStr(QueryList.SelectedItem)) Then
+                Dim report = Reports(CStr(QueryList.SelectedItem)).CreateReport()
+                report.SetDataSource(table)
+                ReportViewer.ReportSource = report
+            End If
         Catch ex As Exception
             MessageBox.Show(ex.Message, Text, MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
