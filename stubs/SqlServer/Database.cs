@@ -25,10 +25,12 @@ public class Database
     }
 
     // Decimal and money columns get REAL storage, so that arithmetic on them divides as SQL Server's decimals do;
+    // text columns compare with NOCASE, as the case-insensitive collation that the stand-in announces;
     // each date column gets triggers that store its values in the one text form that compares and sorts as dates.
     private void Create()
     {
         var schema = File.ReadAllText(Path.Combine(AppContext.BaseDirectory, "schema.sql"));
+        schema = Regex.Replace(schema, @"\bN?VARCHAR\s*\(\s*\d+\s*\)", "$0 COLLATE NOCASE", RegexOptions.IgnoreCase);
         Run(Regex.Replace(schema, @"\b(DECIMAL|NUMERIC)\s*\(\s*\d+\s*,\s*\d+\s*\)|\bMONEY\b", "REAL", RegexOptions.IgnoreCase));
         var tables = new List<string>();
         using (var cmd = new SqliteCommand("SELECT name FROM sqlite_master WHERE type = 'table'", connection))
