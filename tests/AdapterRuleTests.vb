@@ -1,6 +1,10 @@
 Imports EvveTro.dsAPTop50VendorReportTableAdapters
 Imports EvveTro.dsCustomerLineUpAndPricingTableAdapters
+Imports EvveTro.dsHistoricalInventoryOnHandTableAdapters
+Imports EvveTro.dsHistoricalRawMaterialOnHandTableAdapters
 Imports EvveTro.dsOrdersWrittenBySalesmanAndDateTableAdapters
+Imports EvveTro.dsVB_StdCostVarianceByDeptTableAdapters
+Imports EvveTro.dsWorkOrdersToBeReleasedTableAdapters
 
 ' The rules that every table adapter's jobs rest on (job 27 among them), run through the SQL Server stand-in.
 Public Class AdapterRuleTests
@@ -45,8 +49,15 @@ Public Class AdapterRuleTests
         Dim adapter As New CustomerLineUpAndPricingTableAdapter()
 
         adapter.SelectCommandTimeout = 77
+        Assert.Equal(77, adapter.SelectCommandTimeout)
         adapter.GetDataBySKU("SKU")
 
         Assert.Equal(77, adapter.SelectCommandTimeout)
+    End Sub
+
+    <Fact>
+    Public Sub SelectCommandTimeoutReadsBeforeAnyFill()
+        Assert.Equal({30, 30, 30, 30}, {New HistoricalInventoryOnHandTableAdapter().SelectCommandTimeout, New HistoricalRawMaterialOnHandTableAdapter().SelectCommandTimeout,
+            New VB_StdCostVarianceDeptTableAdapter().SelectCommandTimeout, New WorkOrdersToBeReleasedTableAdapter().SelectCommandTimeout})
     End Sub
 End Class

@@ -3,9 +3,7 @@ Namespace dsAPTop50VendorReportTableAdapters
     Partial Public Class APTop50VendorTableAdapter
         Public Property SelectCommandTimeout() As Integer
             Get
-                ' The adapter gets its select command only from a fill or get-data call, so read
-                ' this after one.
-                Return Me.Adapter.SelectCommand.CommandTimeout()
+                Return Me.CommandCollection(0).CommandTimeout
             End Get
             Set(ByVal value As Integer)
                 If(Me.CommandCollection(0) Is Nothing) Then

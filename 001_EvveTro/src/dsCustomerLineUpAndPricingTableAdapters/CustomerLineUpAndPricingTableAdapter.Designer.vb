@@ -24,7 +24,7 @@ Namespace dsCustomerLineUpAndPricingTableAdapters
         
         Public Property SelectCommandTimeout() As Integer
             Get
-                Return Me.Adapter.SelectCommand.CommandTimeout
+                Return Me.CommandCollection(0).CommandTimeout
             End Get
             Set(ByVal value As Integer)
                 If (Me.CommandCollection(0) Is Nothing) Then

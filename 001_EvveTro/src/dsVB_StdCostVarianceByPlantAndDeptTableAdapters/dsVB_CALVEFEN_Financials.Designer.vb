@@ -233,7 +233,7 @@ Namespace dsVB_StdCostVarianceByPlantAndDeptTableAdapters
         
         Public Property SelectCommandTimeout() As Integer
             Get
-                Return Me.Adapter.SelectCommand.CommandTimeout
+                Return Me.CommandCollection(0).CommandTimeout
             End Get
             Set(ByVal value As Integer)
                 If (Me.CommandCollection(0) Is Nothing) Then
@@ -461,7 +461,7 @@ Namespace dsVB_StdCostVarianceByFGTableAdapters
         
         Public Property SelectCommandTimeout() As Integer
             Get
-                Return Me.Adapter.SelectCommand.CommandTimeout
+                Return Me.CommandCollection(0).CommandTimeout
             End Get
             Set(ByVal value As Integer)
                 If (Me.CommandCollection(0) Is Nothing) Then

@@ -2,7 +2,7 @@ Namespace dsVB_StdCostVarianceTableAdapters
     Partial Public Class VB_StdCostVarianceTableAdapter
         Public Property SelectCommandTimeout() As Integer
             Get
-                Return Me.Adapter.SelectCommand.CommandTimeout()
+                Return Me.CommandCollection(0).CommandTimeout
             End Get
             Set(ByVal value As Integer)
                 If(Me.CommandCollection(0) Is Nothing) Then
