@@ -92,6 +92,11 @@ Public Class InventoryQueryTests
         Assert.Equal({10D, 4D, 6D, 8D, 2D, 12D, 1.5D, 12D, 1D, 2D}, {"FGQOH", "QtyOnSalesOrder", "FGAvailQty", "T30", "WK4", "T60", "WK8", "T90", "WK12", "MAXQty"}.Select(Function(c) CDec(row(c))))
         Assert.Equal({6D, 3D, 9D, 2D}, {"QuantityOnHand", "QOH008", "QuanittyOnPurchaseOrder", "QtyRequiredForWO"}.Select(Function(c) CDec(row(c))))
         Assert.Equal(11, CInt(row("WeekNumber")))
+
+        ' Four more shipped in the last sixty days make the thirty- and sixty-day weekly rates equal; the largest still counts.
+        SqlServerFixture.Execute("INSERT INTO AR_InvoiceHistoryHeader (InvoiceNo, CustomerNo, InvoiceDate, ModuleCode, InvoiceType, NonTaxableSalesAmt) VALUES ('I3','C100','2024-02-10','S/O','IN',40);" &
+            "INSERT INTO AR_InvoiceHistoryDetail (InvoiceNo, ItemCode, QuantityShipped) VALUES ('I3','SKU1',4)")
+        Assert.Equal(2D, CDec(New KitDetailReportTableAdapter().GetDataByAsOfDate(#3/15/2024#).Rows(0)("MAXQty")))
     End Sub
 
     <Fact>

@@ -195,9 +195,9 @@ Namespace dsKitDetailReportTableAdapters
                 "ISNULL(T90Ship.SOQtyShipped,0) AS T90, " & vbCrLf & _
                 "ISNULL(T90Ship.SOQtyShipped,0) / 12 AS WK12, " & vbCrLf & _
                 "ISNULL(CASE " & vbCrLf & _
-                "WHEN ISNULL(T30Ship.SOQtyShipped / 4, 0) > ISNULL(T60Ship.SOQtyShipped / 8, 0) AND ISNULL(T30Ship.SOQtyShipped / 4, 0) > ISNULL(T90Ship.SOQtyShipped / 12, 0) THEN ISNULL(T30Ship.SOQtyShipped / 4, 0) " & vbCrLf & _
-                "WHEN ISNULL(T60Ship.SOQtyShipped / 8, 0) > ISNULL(T30Ship.SOQtyShipped / 4, 0) AND ISNULL(T60Ship.SOQtyShipped / 8, 0) > ISNULL(T90Ship.SOQtyShipped / 12, 0) THEN ISNULL(T60Ship.SOQtyShipped / 8, 0) " & vbCrLf & _
-                "WHEN ISNULL(T90Ship.SOQtyShipped / 12, 0) > ISNULL(T30Ship.SOQtyShipped / 4, 0) AND ISNULL(T90Ship.SOQtyShipped / 12, 0) > ISNULL(T60Ship.SOQtyShipped / 8, 0) THEN ISNULL(T90Ship.SOQtyShipped / 12, 0) " & vbCrLf & _
+                "WHEN ISNULL(T30Ship.SOQtyShipped / 4, 0) >= ISNULL(T60Ship.SOQtyShipped / 8, 0) AND ISNULL(T30Ship.SOQtyShipped / 4, 0) >= ISNULL(T90Ship.SOQtyShipped / 12, 0) THEN ISNULL(T30Ship.SOQtyShipped / 4, 0) " & vbCrLf & _
+                "WHEN ISNULL(T60Ship.SOQtyShipped / 8, 0) >= ISNULL(T30Ship.SOQtyShipped / 4, 0) AND ISNULL(T60Ship.SOQtyShipped / 8, 0) >= ISNULL(T90Ship.SOQtyShipped / 12, 0) THEN ISNULL(T60Ship.SOQtyShipped / 8, 0) " & vbCrLf & _
+                "WHEN ISNULL(T90Ship.SOQtyShipped / 12, 0) >= ISNULL(T30Ship.SOQtyShipped / 4, 0) AND ISNULL(T90Ship.SOQtyShipped / 12, 0) >= ISNULL(T60Ship.SOQtyShipped / 8, 0) THEN ISNULL(T90Ship.SOQtyShipped / 12, 0) " & vbCrLf & _
                 "END,0) AS MAXQty, " & vbCrLf & _
                 "ISNULL(KitsOH.QuantityOnHand,0) AS QuantityOnHand, " & vbCrLf & _
                 "ISNULL(KitsOH008.QuantityOnHand,0) AS QOH008, " & vbCrLf & _
