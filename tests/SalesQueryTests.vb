@@ -140,6 +140,11 @@ Public Class SalesQueryTests
         Assert.Equal({1050D, 50D, 30D, 70D, 900D}, {"InvoiceAmount", "Freight", "Surcharge", "Fuel", "FurnitureAmount"}.Select(Function(c) CDec(byDate.Rows(0)(c))))
         Assert.Equal("C200", bySalesman.Rows.Cast(Of DataRow).Single()("CustomerNo"))
         Assert.Equal(500D, CDec(bySalesman.Rows(0)("FurnitureAmount")))
+
+        ' A second surcharge code and a second fuel line on I1 add to its amounts and leave its sales counted once.
+        SqlServerFixture.Execute(InvoiceDetails & "('I1','4','RAW1','Surcharge',0,20,20), ('I1','5','/FUEL','Fuel',0,5,5)")
+        Dim twice = adapter.GetDataByDate(#2/1/2024#, #2/29/2024#)
+        Assert.Equal({1050D, 50D, 50D, 75D, 875D}, {"InvoiceAmount", "Freight", "Surcharge", "Fuel", "FurnitureAmount"}.Select(Function(c) CDec(twice.Rows(0)(c))))
     End Sub
 
     <Fact>

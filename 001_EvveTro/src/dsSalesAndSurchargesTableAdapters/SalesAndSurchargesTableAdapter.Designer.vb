@@ -194,7 +194,7 @@ Namespace dsSalesAndSurchargesTableAdapters
                 "AR_InvoiceHistoryHeader LEFT JOIN AR_Customer ON AR_InvoiceHistoryHeader.ARDivisionNo=AR_Customer.ARDivisionNo AND AR_InvoiceHistoryHeader.CustomerNo=AR_Customer.CustomerNo"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)& _ 
                 "LEFT JOIN AR_InvoiceHistoryDetail ON AR_InvoiceHistoryHeader.InvoiceNo=AR_InvoiceHistoryDetail.InvoiceNo"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)& _ 
                 "LEFT JOIN   "&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)& _ 
-                "("&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)& _ 
+                "(SELECT InvoiceNo, SUM(ExtensionAmt) AS ExtensionAmt FROM ("&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)& _ 
                 "/* Fuel */"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)& _ 
                 "SELECT     "&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)& _ 
                 "AR_InvoiceHistoryDetail.InvoiceNo, "&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)& _ 
@@ -207,9 +207,9 @@ Namespace dsSalesAndSurchargesTableAdapters
                 "AR_InvoiceHistoryDetail LEFT OUTER JOIN AR_InvoiceHistoryHeader ON AR_InvoiceHistoryDetail.InvoiceNo=AR_InvoiceHistoryHeader.InvoiceNo"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)& _ 
                 "WHERE     "&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)& _ 
                 "AR_InvoiceHistoryDetail.ItemCode = '/FUEL'"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)& _ 
-                ") Fuel ON AR_InvoiceHistoryHeader.InvoiceNo = Fuel.InvoiceNo "&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)& _ 
+                ") FuelLines GROUP BY InvoiceNo) Fuel ON AR_InvoiceHistoryHeader.InvoiceNo = Fuel.InvoiceNo "&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)& _ 
                 "LEFT JOIN"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)& _ 
-                "("&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)& _ 
+                "(SELECT InvoiceNo, SUM(SoUnitPrice) AS SoUnitPrice FROM ("&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)& _ 
                 "/* Surcharge */"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)& _ 
                 "SELECT     "&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)& _ 
                 "AR_InvoiceHistoryHeader.InvoiceNo, "&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)& _ 
@@ -222,7 +222,7 @@ Namespace dsSalesAndSurchargesTableAdapters
                 "WHERE     "&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)& _ 
                 "AR_InvoiceHistoryDetail.ItemCode LIKE 'POLY%' OR AR_InvoiceHistoryDetail.ItemCode LIKE 'RAW%'"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)& _ 
                 "GROUP BY AR_InvoiceHistoryHeader.InvoiceNo, AR_InvoiceHistoryDetail.ItemCode,AR_InvoiceHistoryHeader.InvoiceDate, AR_InvoiceHistoryHeader.CustomerNo"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)& _ 
-                ") Surcharge ON AR_InvoiceHistoryHeader.InvoiceNo = Surcharge.InvoiceNo"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)& _ 
+                ") SurchargeByItem GROUP BY InvoiceNo) Surcharge ON AR_InvoiceHistoryHeader.InvoiceNo = Surcharge.InvoiceNo"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)& _ 
                 "WHERE     "&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)& _ 
                 "AR_InvoiceHistoryHeader.ModuleCode = 'S/O' "&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)& _ 
                 "AND AR_InvoiceHistoryHeader.InvoiceType = 'IN' "&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)& _ 
@@ -259,7 +259,7 @@ Namespace dsSalesAndSurchargesTableAdapters
                 "AR_InvoiceHistoryHeader LEFT JOIN AR_Customer ON AR_InvoiceHistoryHeader.ARDivisionNo=AR_Customer.ARDivisionNo AND AR_InvoiceHistoryHeader.CustomerNo=AR_Customer.CustomerNo"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)& _ 
                 "LEFT JOIN AR_InvoiceHistoryDetail ON AR_InvoiceHistoryHeader.InvoiceNo=AR_InvoiceHistoryDetail.InvoiceNo"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)& _ 
                 "LEFT JOIN   "&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)& _ 
-                "("&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)& _ 
+                "(SELECT InvoiceNo, SUM(ExtensionAmt) AS ExtensionAmt FROM ("&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)& _ 
                 "/* Fuel */"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)& _ 
                 "SELECT     "&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)& _ 
                 "AR_InvoiceHistoryDetail.InvoiceNo, "&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)& _ 
@@ -272,9 +272,9 @@ Namespace dsSalesAndSurchargesTableAdapters
                 "AR_InvoiceHistoryDetail LEFT OUTER JOIN AR_InvoiceHistoryHeader ON AR_InvoiceHistoryDetail.InvoiceNo=AR_InvoiceHistoryHeader.InvoiceNo"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)& _ 
                 "WHERE     "&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)& _ 
                 "AR_InvoiceHistoryDetail.ItemCode = '/FUEL'"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)& _ 
-                ") Fuel ON AR_InvoiceHistoryHeader.InvoiceNo = Fuel.InvoiceNo "&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)& _ 
+                ") FuelLines GROUP BY InvoiceNo) Fuel ON AR_InvoiceHistoryHeader.InvoiceNo = Fuel.InvoiceNo "&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)& _ 
                 "LEFT JOIN"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)& _ 
-                "("&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)& _ 
+                "(SELECT InvoiceNo, SUM(SoUnitPrice) AS SoUnitPrice FROM ("&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)& _ 
                 "/* Surcharge */"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)& _ 
                 "SELECT     "&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)& _ 
                 "AR_InvoiceHistoryHeader.InvoiceNo, "&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)& _ 
@@ -287,7 +287,7 @@ Namespace dsSalesAndSurchargesTableAdapters
                 "WHERE     "&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)& _ 
                 "AR_InvoiceHistoryDetail.ItemCode LIKE 'POLY%' OR AR_InvoiceHistoryDetail.ItemCode LIKE 'RAW%'"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)& _ 
                 "GROUP BY AR_InvoiceHistoryHeader.InvoiceNo, AR_InvoiceHistoryDetail.ItemCode,AR_InvoiceHistoryHeader.InvoiceDate, AR_InvoiceHistoryHeader.CustomerNo"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)& _ 
-                ") Surcharge ON AR_InvoiceHistoryHeader.InvoiceNo = Surcharge.InvoiceNo"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)& _ 
+                ") SurchargeByItem GROUP BY InvoiceNo) Surcharge ON AR_InvoiceHistoryHeader.InvoiceNo = Surcharge.InvoiceNo"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)& _ 
                 "WHERE     "&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)& _ 
                 "AR_InvoiceHistoryHeader.ModuleCode = 'S/O' "&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)& _ 
                 "AND AR_InvoiceHistoryHeader.InvoiceType = 'IN' "&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)& _ 
