@@ -268,7 +268,7 @@ Namespace dsKitDetailReportTableAdapters
                 vbTab & "AR_InvoiceHistoryHeader.ModuleCode = 'S/O' " & vbCrLf & _
                 vbTab & "AND AR_InvoiceHistoryHeader.InvoiceType = 'IN' " & vbCrLf & _
                 vbTab & "AND AR_InvoiceHistoryHeader.NonTaxableSalesAmt > 0 " & vbCrLf & _
-                vbTab & "AND AR_InvoiceHistoryHeader.InvoiceDate >= DATEADD(dd, - 91, @AsOfDate)" & vbCrLf & _
+                vbTab & "AND AR_InvoiceHistoryHeader.InvoiceDate BETWEEN DATEADD(dd, - 91, @AsOfDate) AND @AsOfDate" & vbCrLf & _
                 vbTab & "GROUP BY AR_InvoiceHistoryDetail.ItemCode" & vbCrLf & _
                 ") T90Ship ON CI_Item.ItemCode=T90Ship.ItemCode" & vbCrLf & _
                 "LEFT JOIN " & vbCrLf & _
@@ -282,7 +282,7 @@ Namespace dsKitDetailReportTableAdapters
                 vbTab & "AR_InvoiceHistoryHeader.ModuleCode = 'S/O' " & vbCrLf & _
                 vbTab & "AND AR_InvoiceHistoryHeader.InvoiceType = 'IN' " & vbCrLf & _
                 vbTab & "AND AR_InvoiceHistoryHeader.NonTaxableSalesAmt > 0 " & vbCrLf & _
-                vbTab & "AND AR_InvoiceHistoryHeader.InvoiceDate >= DATEADD(dd, - 61, @AsOfDate)" & vbCrLf & _
+                vbTab & "AND AR_InvoiceHistoryHeader.InvoiceDate BETWEEN DATEADD(dd, - 61, @AsOfDate) AND @AsOfDate" & vbCrLf & _
                 vbTab & "GROUP BY AR_InvoiceHistoryDetail.ItemCode" & vbCrLf & _
                 ") T60Ship ON CI_Item.ItemCode=T60Ship.ItemCode" & vbCrLf & _
                 "LEFT JOIN " & vbCrLf & _
@@ -296,7 +296,7 @@ Namespace dsKitDetailReportTableAdapters
                 vbTab & "AR_InvoiceHistoryHeader.ModuleCode = 'S/O' " & vbCrLf & _
                 vbTab & "AND AR_InvoiceHistoryHeader.InvoiceType = 'IN' " & vbCrLf & _
                 vbTab & "AND AR_InvoiceHistoryHeader.NonTaxableSalesAmt > 0 " & vbCrLf & _
-                vbTab & "AND AR_InvoiceHistoryHeader.InvoiceDate >= DATEADD(dd, - 31, @AsOfDate)" & vbCrLf & _
+                vbTab & "AND AR_InvoiceHistoryHeader.InvoiceDate BETWEEN DATEADD(dd, - 31, @AsOfDate) AND @AsOfDate" & vbCrLf & _
                 vbTab & "GROUP BY AR_InvoiceHistoryDetail.ItemCode" & vbCrLf & _
                 ") T30Ship ON CI_Item.ItemCode=T30Ship.ItemCode" & vbCrLf & _
                 "LEFT JOIN" & vbCrLf & _

@@ -310,7 +310,7 @@ Namespace dsWELDETORFlashReportTableAdapters
                 vbTab & "AR_InvoiceHistoryHeader.ModuleCode = 'S/O' " & vbCrLf &
                 vbTab & "AND AR_InvoiceHistoryHeader.InvoiceType = 'IN' " & vbCrLf &
                 vbTab & "AND AR_InvoiceHistoryHeader.NonTaxableSalesAmt > 0 " & vbCrLf &
-                vbTab & "AND AR_InvoiceHistoryHeader.InvoiceDate >= DATEADD(dd, - 31, @AsOfDate)" & vbCrLf &
+                vbTab & "AND AR_InvoiceHistoryHeader.InvoiceDate BETWEEN DATEADD(dd, - 31, @AsOfDate) AND @AsOfDate" & vbCrLf &
                 vbTab & "AND ((CustomerNo = 'WELDETOR50') OR (CustomerNo = 'WELDETOR51') OR (CustomerNo = 'WELDETOR52'))" & vbCrLf &
                 vbTab & "GROUP BY AR_InvoiceHistoryDetail.ItemCode" & vbCrLf &
                 ") T30WELDETOR ON WELDETOR_SKU.SKU=T30WELDETOR.ItemCode" & vbCrLf &
