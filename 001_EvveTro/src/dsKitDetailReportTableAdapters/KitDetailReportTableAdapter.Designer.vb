@@ -241,7 +241,7 @@ Namespace dsKitDetailReportTableAdapters
                 vbTab & "CI_Item.StandardUnitCost" & vbCrLf & _
                 vbTab & "FROM CI_Item LEFT OUTER JOIN BM_BillDetail ON CI_Item.ItemCode = BM_BillDetail.ComponentItemCode" & vbCrLf & _
                 vbTab & "WHERE CI_Item.ProductLine = '0124' AND BM_BillDetail.Revision = '000'" & vbCrLf & _
-                ") BOMKitCost ON KitsWIP.BillNo=BOMKitCost.BillNo" & vbCrLf & _
+                ") BOMKitCost ON KitsWIP.BillNo=BOMKitCost.BillNo AND KitsWIP.ItemCode=BOMKitCost.ItemCode" & vbCrLf & _
                 "INNER JOIN CI_Item ON BOMKitCost.BillNo=CI_Item.ItemCode" & vbCrLf & _
                 "LEFT JOIN IM_ItemWarehouse ON CI_Item.ItemCode=IM_ItemWarehouse.ItemCode" & vbCrLf & _
                 "LEFT JOIN" & vbCrLf & _
@@ -321,7 +321,7 @@ Namespace dsKitDetailReportTableAdapters
                 vbTab & ") BOMKitCost ON IM_ItemWarehouse.ItemCode = BOMKitCost.ItemCode" & vbCrLf & _
                 vbTab & "WHERE     " & vbCrLf & _
                 vbTab & "IM_ItemWarehouse.WarehouseCode = '008'" & vbCrLf & _
-                ") KitsOH008 ON CI_Item.ItemCode=KitsOH008.BillNo" & vbCrLf & _
+                ") KitsOH008 ON CI_Item.ItemCode=KitsOH008.BillNo AND BOMKitCost.ItemCode=KitsOH008.ItemCode" & vbCrLf & _
                 "LEFT JOIN" & vbCrLf & _
                 "(/* KitsOH */" & vbCrLf & _
                 vbTab & "SELECT " & vbCrLf & _
@@ -344,7 +344,7 @@ Namespace dsKitDetailReportTableAdapters
                 vbTab & "CI_Item.ProductLine," & vbCrLf & _
                 vbTab & "BM_BillDetail.BillNo, " & vbCrLf & _
                 vbTab & "CI_Item.StandardUnitCost" & vbCrLf & _
-                ") KitsOH ON CI_Item.ItemCode=KitsOH.BillNo" & vbCrLf & _
+                ") KitsOH ON CI_Item.ItemCode=KitsOH.BillNo AND BOMKitCost.ItemCode=KitsOH.ItemCode" & vbCrLf & _
                 "LEFT JOIN" & vbCrLf & _
                 "(" & vbCrLf & _
                 "/* KitsOPO */" & vbCrLf & _
@@ -368,7 +368,7 @@ Namespace dsKitDetailReportTableAdapters
                 vbTab & ") BOMKitCost ON IM_ItemWarehouse.ItemCode = BOMKitCost.ItemCode" & vbCrLf & _
                 vbTab & "WHERE     " & vbCrLf & _
                 vbTab & "IM_ItemWarehouse.WarehouseCode = '008'" & vbCrLf & _
-                ") KitsOPO ON CI_Item.ItemCode=KitsOPO.BillNo" & vbCrLf & _
+                ") KitsOPO ON CI_Item.ItemCode=KitsOPO.BillNo AND BOMKitCost.ItemCode=KitsOPO.ItemCode" & vbCrLf & _
                 "WHERE     " & vbCrLf & _
                 "IM_ItemWarehouse.WarehouseCode = '301'" & vbCrLf & _
                 "ORDER BY CI_Item.UDF_Group,CI_Item.UDF_Fabriccodes,CI_Item.ItemCode"

@@ -198,7 +198,7 @@ Namespace dsWELDETORFlashReportTableAdapters
                 "ISNULL(KitsOH.QuantityOnHand, 0) AS KITQOH" & vbCrLf &
                 "FROM" & vbCrLf &
                 "WELDETOR_SKU LEFT OUTER JOIN " & vbCrLf &
-                "(/* KitsOH */" & vbCrLf &
+                "(SELECT BillNo, SUM(QuantityOnHand) AS QuantityOnHand FROM (/* KitsOH */" & vbCrLf &
                 vbTab & "SELECT " & vbCrLf &
                 vbTab & "CI_Item.ItemCode," & vbCrLf &
                 vbTab & "CI_Item.ItemCodeDesc, " & vbCrLf &
@@ -219,9 +219,9 @@ Namespace dsWELDETORFlashReportTableAdapters
                 vbTab & "CI_Item.ProductLine," & vbCrLf &
                 vbTab & "BM_BillDetail.BillNo, " & vbCrLf &
                 vbTab & "CI_Item.StandardUnitCost" & vbCrLf &
-                ") KitsOH ON WELDETOR_SKU.SKU=KitsOH.BillNo" & vbCrLf &
+                ") KitsOHByComponent GROUP BY BillNo) KitsOH ON WELDETOR_SKU.SKU=KitsOH.BillNo" & vbCrLf &
                 "LEFT JOIN" & vbCrLf &
-                "(/* KitsOPO */" & vbCrLf &
+                "(SELECT BillNo, SUM(QuantityOnPurchaseOrder) AS QuantityOnPurchaseOrder FROM (/* KitsOPO */" & vbCrLf &
                 vbTab & "SELECT     " & vbCrLf &
                 vbTab & "BOMKitCost.BillNo, " & vbCrLf &
                 vbTab & "BOMKitCost.ItemCode, " & vbCrLf &
@@ -242,9 +242,9 @@ Namespace dsWELDETORFlashReportTableAdapters
                 vbTab & ") BOMKitCost ON IM_ItemWarehouse.ItemCode = BOMKitCost.ItemCode" & vbCrLf &
                 vbTab & "WHERE     " & vbCrLf &
                 vbTab & "IM_ItemWarehouse.WarehouseCode = '008'" & vbCrLf &
-                ") KitsOPO ON WELDETOR_SKU.SKU=KitsOPO.BillNo" & vbCrLf &
+                ") KitsOPOByComponent GROUP BY BillNo) KitsOPO ON WELDETOR_SKU.SKU=KitsOPO.BillNo" & vbCrLf &
                 "LEFT JOIN" & vbCrLf &
-                "(/* KitsWIP */" & vbCrLf &
+                "(SELECT BillNo, SUM(QtyRequiredForWO) AS QtyRequiredForWO FROM (/* KitsWIP */" & vbCrLf &
                 vbTab & "SELECT    " & vbCrLf &
                 vbTab & "BOMKitCost.BillNo, " & vbCrLf &
                 vbTab & "BOMKitCost.ItemCode, " & vbCrLf &
@@ -265,9 +265,9 @@ Namespace dsWELDETORFlashReportTableAdapters
                 vbTab & "WHERE     " & vbCrLf &
                 vbTab & "IM_ItemWarehouse.WarehouseCode IN ('009','101','102','103','104','105','201','202','203','204')" & vbCrLf &
                 vbTab & "GROUP BY BOMKitCost.BillNo, BOMKitCost.ItemCode" & vbCrLf &
-                ") KitsWIP ON WELDETOR_SKU.SKU=KitsWIP.BillNo" & vbCrLf &
+                ") KitsWIPByComponent GROUP BY BillNo) KitsWIP ON WELDETOR_SKU.SKU=KitsWIP.BillNo" & vbCrLf &
                 "LEFT JOIN" & vbCrLf &
-                "(/* KitsOH-008 */" & vbCrLf &
+                "(SELECT BillNo, SUM(QuantityOnHand) AS QuantityOnHand FROM (/* KitsOH-008 */" & vbCrLf &
                 vbTab & "SELECT     " & vbCrLf &
                 vbTab & "BOMKitCost.BillNo, " & vbCrLf &
                 vbTab & "BOMKitCost.ItemCode, " & vbCrLf &
@@ -288,7 +288,7 @@ Namespace dsWELDETORFlashReportTableAdapters
                 vbTab & ") BOMKitCost ON IM_ItemWarehouse.ItemCode = BOMKitCost.ItemCode" & vbCrLf &
                 vbTab & "WHERE     " & vbCrLf &
                 vbTab & "IM_ItemWarehouse.WarehouseCode = '008'" & vbCrLf &
-                ") KitsOH008 ON WELDETOR_SKU.SKU=KitsOH008.BillNo" & vbCrLf &
+                ") KitsOH008ByComponent GROUP BY BillNo) KitsOH008 ON WELDETOR_SKU.SKU=KitsOH008.BillNo" & vbCrLf &
                 ") WELDETOR_RM ON WELDETOR_SKU.SKU=WELDETOR_RM.SKU" & vbCrLf &
                 "INNER JOIN" & vbCrLf &
                 "(/* WELDETOR_FG */" & vbCrLf &
@@ -332,7 +332,7 @@ Namespace dsWELDETORFlashReportTableAdapters
                 ") WELDETOR_FG ON WELDETOR_SKU.SKU=WELDETOR_FG.SKU" & vbCrLf &
                 "INNER JOIN CI_Item ON WELDETOR_SKU.SKU=CI_Item.ItemCode" & vbCrLf &
                 "LEFT OUTER JOIN" & vbCrLf &
-                "(/* KitsWIP */" & vbCrLf &
+                "(SELECT BillNo, SUM(QtyRequiredForWO) AS QtyRequiredForWO FROM (/* KitsWIP */" & vbCrLf &
                 vbTab & "SELECT    " & vbCrLf &
                 vbTab & "BOMKitCost.BillNo, " & vbCrLf &
                 vbTab & "BOMKitCost.ItemCode, " & vbCrLf &
@@ -353,7 +353,7 @@ Namespace dsWELDETORFlashReportTableAdapters
                 vbTab & "WHERE     " & vbCrLf &
                 vbTab & "IM_ItemWarehouse.WarehouseCode IN ('009','101','102','103','104','105','201','202','203','204')" & vbCrLf &
                 vbTab & "GROUP BY BOMKitCost.BillNo, BOMKitCost.ItemCode" & vbCrLf &
-                ") KitsWIP ON WELDETOR_RM.SKU = KitsWIP.BillNo" & vbCrLf &
+                ") KitsWIPByComponent GROUP BY BillNo) KitsWIP ON WELDETOR_RM.SKU = KitsWIP.BillNo" & vbCrLf &
                 "ORDER BY " & vbCrLf &
                 "CI_Item.UDF_Group, " & vbCrLf &
                 "CI_Item.UDF_Fabriccodes, " & vbCrLf &
