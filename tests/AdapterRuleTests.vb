@@ -6,7 +6,7 @@ Imports EvveTro.dsOrdersWrittenBySalesmanAndDateTableAdapters
 Imports EvveTro.dsVB_StdCostVarianceByDeptTableAdapters
 Imports EvveTro.dsWorkOrdersToBeReleasedTableAdapters
 
-' The rules that every table adapter's jobs rest on (job 27 among them), run through the SQL Server stand-in.
+' The rules that every table adapter's queries rest on, run through the SQL Server stand-in.
 Public Class AdapterRuleTests
     Inherits StandInTests
 

@@ -6,7 +6,7 @@ Imports EvveTro.dsVB_StdCostVarianceTableAdapters
 Imports EvveTro.dsVB_WorkOrderAgingByPlantTableAdapters
 Imports EvveTro.dsWorkOrdersToBeReleasedTableAdapters
 
-' Jobs 18-23 and 25: the standard cost variance and work order queries, run through the SQL Server stand-in.
+' The standard cost variance and work order queries, run through the SQL Server stand-in.
 Public Class CostVarianceQueryTests
     Inherits StandInTests
 

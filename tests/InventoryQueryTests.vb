@@ -5,7 +5,7 @@ Imports EvveTro.dsHistoricalRawMaterialOnHandTableAdapters
 Imports EvveTro.dsKitDetailReportTableAdapters
 Imports EvveTro.dsWELDETORFlashReportTableAdapters
 
-' Jobs 2, 5, 6, 7, 9 and 24: the inventory report queries, run through the SQL Server stand-in.
+' The inventory report queries, run through the SQL Server stand-in.
 Public Class InventoryQueryTests
     Inherits StandInTests
 

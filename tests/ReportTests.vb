@@ -2,7 +2,7 @@ Imports System.ComponentModel
 Imports CrystalDecisions.CrystalReports.Engine
 Imports CrystalDecisions.ReportSource
 
-' Job 26: the three reports, as their cached wrappers make them for the main window.
+' The three reports, as their cached wrappers make them for the main window.
 Public Class ReportTests
     <Theory>
     <InlineData(GetType(CachedItemRankByAllCustomerReport), 17)>

@@ -11,7 +11,7 @@ Imports EvveTro.dsSalesCommissionTableAdapters
 Imports EvveTro.dsShipmentsByProductLineTableAdapters
 Imports EvveTro.dsUnitsByMonthTableAdapters
 
-' Jobs 1, 3, 4, 8 and 10-17: the sales and AP report queries, run through the SQL Server stand-in.
+' The sales and AP report queries, run through the SQL Server stand-in.
 Public Class SalesQueryTests
     Inherits StandInTests
 
