@@ -122,9 +122,7 @@ Public Class CachedCustomerDashboardReport
     End Function
 
     Public Overridable Function GetCustomizedCacheKey(request As RequestContext) As String Implements ICachedReport.GetCustomizedCacheKey
-        Dim key As String = Nothing
-
-        Return key
+        Return Nothing
     End Function
 
 End Class

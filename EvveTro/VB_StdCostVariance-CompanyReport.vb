@@ -187,8 +187,6 @@ Public Class CachedVB_StdCostVariance_CompanyReport
     End Function
 
     Public Overridable Function GetCustomizedCacheKey(ByVal request As RequestContext) As String Implements CrystalDecisions.ReportSource.ICachedReport.GetCustomizedCacheKey
-        Dim key As String = Nothing
-
         'The key is used to lookup the cached report from the Cache.
         'By default this function returns null which means CachedReportSource will use
         'the ViewerState as the cache key.
@@ -196,6 +194,6 @@ Public Class CachedVB_StdCostVariance_CompanyReport
         'Note: It is not recommended to use HttpContext in this function because
         'for EditReportPart, the call is from a WebService so HttpContext is not available.
 
-        Return key
+        Return Nothing
     End Function
 End Class
