@@ -17,7 +17,7 @@ namespace EvveTro {
             get {
                 return true;
             }
-			// Assignments are ignored, so caching stays on whatever a caller sets.
+			// Assignments are ignored, so caching stays on, whatever a caller sets.
 			set {
 				// Do nothing
 			}
