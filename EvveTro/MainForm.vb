@@ -46,6 +46,8 @@ Public Class MainForm
     Private Sub RunButton_Click(ByVal sender As Object, ByVal e As EventArgs) Handles RunButton.Click
         Try
             Dim table = Queries(CStr(QueryList.SelectedItem))()
+            ' Under Mono the grid keeps its first shown column for the next table; moving to the first cell resets it.
+            If ResultGrid.RowCount > 0 Then ResultGrid.CurrentCell = ResultGrid(0, 0)
             ResultGrid.DataSource = table
             ReportViewer.ReportSource = Nothing
             If Reports.ContainsKey(CStr(QueryList.SelectedItem)) Then
